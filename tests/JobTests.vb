@@ -118,24 +118,16 @@ Public Class JobTests
             End Sub)
     End Sub
 
-    <Fact>
-    Sub OkWritesCheckedLanguageAndEnds()
-        Dim registry = Install("ok", "pt-BR", "pt-BR", "en-EN")
+    <Theory>
+    <InlineData("OK", "en-EN")>
+    <InlineData("Cancel", "pt-BR")>
+    Sub OkWritesCheckedLanguageCancelLeavesItAndBothEnd(button As String, expected As String)
+        Dim registry = Install(button, "pt-BR", "pt-BR", "en-EN")
         Run(registry, Sub()
                           Click("English")
-                          Click("OK")
+                          Click(button)
                       End Sub)
-        Assert.Equal("en-EN", Locale(registry))
-    End Sub
-
-    <Fact>
-    Sub CancelEndsAndLeavesLocale()
-        Dim registry = Install("cancel", "pt-BR", "pt-BR", "en-EN")
-        Run(registry, Sub()
-                          Click("English")
-                          Click("Cancel")
-                      End Sub)
-        Assert.Equal("pt-BR", Locale(registry))
+        Assert.Equal(expected, Locale(registry))
     End Sub
 
     <Fact>
