@@ -140,9 +140,10 @@ Public Class JobTests
                 Dim box = XDo("search --sync --onlyvisible --maxdepth 1 --name ""^About$""")
                 Assert.NotEqual("", box)
                 XDo("key --window " & box & " Return")
-                Do While XDo("search --onlyvisible --maxdepth 1 --name ""^About$""") <> ""
+                For tries = 1 To 300
+                    If XDo("search --onlyvisible --maxdepth 1 --name ""^About$""") = "" Then Exit For
                     Threading.Thread.Sleep(100)
-                Loop
+                Next
                 Click("Cancel")
             End Sub)
     End Sub
