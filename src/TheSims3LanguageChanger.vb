@@ -114,6 +114,9 @@ Public Class TheSims3LanguageChanger
 
     Private Sub btnAplicar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAplicar.Click
         ' atualiza o idioma no registro
+        ' With no button checked there is no language to write, so nothing is written and the form
+        ' stays open.
+        If getidioma() = "" Then Exit Sub
         Dim objRegKey As Win32.RegistryKey
         Dim objRegSubKey As Win32.RegistryKey
 
@@ -122,7 +125,6 @@ Public Class TheSims3LanguageChanger
         ' rights.
         objRegSubKey = objRegKey.OpenSubKey("SOFTWARE\\Sims\\The Sims 3", True)
 
-        ' If no button is checked, an empty Locale is written.
         objRegSubKey.SetValue("Locale", getidioma)
         End
     End Sub

@@ -131,6 +131,17 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Sub OkWithNoLanguageCheckedKeepsLocaleAndStaysOpen()
+        ' ja-JP has no button, and no listed language is installed: every button is off and unchecked.
+        Dim registry = Install("none", "ja-JP", "ja-JP")
+        Run(registry, Sub()
+                          Click("OK")
+                          Click("Cancel")
+                      End Sub)
+        Assert.Equal("ja-JP", Locale(registry))
+    End Sub
+
+    <Fact>
     Sub AboutLinkOpensAboutBox()
         Run(Install("about", "pt-BR", "pt-BR"),
             Sub()
