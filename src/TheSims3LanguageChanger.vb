@@ -68,10 +68,10 @@ Public Class TheSims3LanguageChanger
         ' bloqueia a exucucao se nao achar a instalacao do sims 3
         If Err.Number = 91 Or myLang = "" Or gameLocation = "" Or gameFound = False Then
             ' End terminates the process at once, and the form is never shown.
-            Dim result As MsgBoxResult = MsgBox("The Sims 3 data not found.", MsgBoxStyle.Critical, "Error")
+            MsgBox("The Sims 3 data not found.", MsgBoxStyle.Critical, "Error")
             End
         ElseIf Not Err.Number = 0 And Not Err.Number = 91 Then
-            Dim result As MsgBoxResult = MsgBox("Unknown error.", MsgBoxStyle.Critical, "Error")
+            MsgBox("Unknown error.", MsgBoxStyle.Critical, "Error")
             End
         End If
 
@@ -207,6 +207,6 @@ Public Class TheSims3LanguageChanger
 
 
     Private Sub lnkAbout_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkAbout.LinkClicked
-        Dim result As MsgBoxResult = MsgBox("The Sims 3 Language Changer" & vbCr & "A freeware tool for The Sims 3" & vbCr & vbCr & "2009, Brazil" & vbCr & "Created by Jane Example", MsgBoxStyle.Information, "About")
+        MsgBox("The Sims 3 Language Changer" & vbCr & "A freeware tool for The Sims 3" & vbCr & vbCr & "2009, Brazil" & vbCr & "Created by Jane Example", MsgBoxStyle.Information, "About")
     End Sub
 End Class
