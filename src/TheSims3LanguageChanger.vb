@@ -49,7 +49,7 @@ Public Class TheSims3LanguageChanger
         Dim objRegKey As Win32.RegistryKey
         Dim objRegSubKey As Win32.RegistryKey
         objRegKey = Win32.Registry.LocalMachine
-        objRegSubKey = objRegKey.OpenSubKey("SOFTWARE\\Sims\\The Sims 3")
+        objRegSubKey = objRegKey.OpenSubKey("SOFTWARE\Sims\The Sims 3")
 
 
         Err.Clear()
@@ -123,7 +123,7 @@ Public Class TheSims3LanguageChanger
         objRegKey = Win32.Registry.LocalMachine
         ' True opens the key for writing. Writing under LocalMachine usually needs elevated
         ' rights.
-        objRegSubKey = objRegKey.OpenSubKey("SOFTWARE\\Sims\\The Sims 3", True)
+        objRegSubKey = objRegKey.OpenSubKey("SOFTWARE\Sims\The Sims 3", True)
 
         objRegSubKey.SetValue("Locale", getidioma)
         End
