@@ -116,7 +116,8 @@ Public Class TheSims3LanguageChanger
         ' atualiza o idioma no registro
         ' With no button checked there is no language to write, so nothing is written and the form
         ' stays open.
-        If getidioma() = "" Then Exit Sub
+        Dim idioma As String = getidioma()
+        If idioma = "" Then Exit Sub
         Dim objRegKey As Win32.RegistryKey
         Dim objRegSubKey As Win32.RegistryKey
 
@@ -125,7 +126,7 @@ Public Class TheSims3LanguageChanger
         ' rights.
         objRegSubKey = objRegKey.OpenSubKey("SOFTWARE\Sims\The Sims 3", True)
 
-        objRegSubKey.SetValue("Locale", getidioma)
+        objRegSubKey.SetValue("Locale", idioma)
         End
     End Sub
 
